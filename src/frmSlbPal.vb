@@ -1,0 +1,3 @@
+Friend Class frmSlbPal
+    Inherits System.Windows.Forms.Form
+End Class

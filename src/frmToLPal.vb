@@ -1,0 +1,3 @@
+Friend Class frmToLPal
+    Inherits System.Windows.Forms.Form
+End Class

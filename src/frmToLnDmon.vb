@@ -1,0 +1,3 @@
+Friend Class frmToLnDmon
+    Inherits System.Windows.Forms.Form
+End Class
