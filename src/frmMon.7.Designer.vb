@@ -673,7 +673,6 @@ Partial Class frmMon
         Me.TolConeBtn.TabIndex = 240
         Me.TolConeBtn.Text = "接続する"
         Me.TolConeBtn.UseVisualStyleBackColor = False
-        Me.TolConeBtn.Visible = False
         Me.FileWBtn.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.FileWBtn.Cursor = System.Windows.Forms.Cursors.Default
         Me.FileWBtn.ForeColor = System.Drawing.SystemColors.ControlText

@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' What the tests share: the program's folder holds the shipped settings files (under the test
 ''' host the program's My.Application.Info.DirectoryPath is the host's folder), and the modal
@@ -50,6 +52,10 @@ Public Module TestSupport
 
     Private Function AllText(ByVal c As Control) As String
         Dim s As String = c.Text
+        ' Mono's message box draws its text itself: read it from the form's string fields.
+        For Each field In c.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If field.FieldType Is GetType(String) Then s &= vbLf & CStr(field.GetValue(c))
+        Next
         For Each child As Control In c.Controls
             s &= vbLf & AllText(child)
         Next
