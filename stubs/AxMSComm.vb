@@ -80,7 +80,7 @@ Namespace AxMSCommLib
                 Dim bytes As Byte() = Encoding.GetEncoding(28591).GetBytes(CStr(value))
                 Try
                     client.GetStream().Write(bytes, 0, bytes.Length)
-                Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is SocketException
+                Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is SocketException OrElse TypeOf ex Is InvalidOperationException
                     ' A line whose far end is gone loses what is written, as a serial line does.
                 End Try
             End Set

@@ -1,0 +1,72 @@
+Public Class MonitorTests
+
+    Private Function Connected() As frmMon
+        Dim mon = StartLikeMain()
+        mon.TolConeBtn.PerformClick()
+        Assert.True(RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0))
+        Return mon
+    End Function
+
+    <Fact>
+    Public Sub MonitorShowsTheUnitsDataAndStatusEachCycle()
+        Dim mon = Connected()
+        Unit.SetWord("03A4=0001")
+        Unit.SetWord("0096=12A5") : Unit.SetWord("0004=0011")
+        mon.cmdMon.PerformClick()
+        Assert.Equal("モニタ停止", mon.cmdMon.Text)
+        Assert.False(mon.Command1.Visible)
+        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "12" And mon.UnitSTTx.Text <> ""))
+        Assert.Equal("A5", mon.IoBtDTx(0).Text)
+        Assert.Contains("ボードレディ", mon.UnitSTTx.Text)
+        Assert.Contains("多重通信運転", mon.UnitSTTx.Text)
+        Assert.Equal(Color.FromArgb(0, 0, &HF0), mon.Controls("IOPLED0").BackColor)
+        Assert.Equal(Color.FromArgb(192, 192, 192), mon.Controls("IOPLED1").BackColor)
+
+        Unit.SetWord("0096=0001")
+        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "00"))
+
+        mon.DspTpComb.SelectedIndex = 2
+        Unit.SetWord("0016=0302")
+        Assert.True(RunUntil(Function() mon.IoBtDTx(0).Text = "2" And mon.IoBtDTx(1).Text = "3"))
+
+        mon.cmdMon.PerformClick()
+        Assert.Equal("モニタ開始", mon.cmdMon.Text)
+        Assert.True(mon.Command1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AlarmTurnsTheButtonRedAndTheWindowShowsBitsAndHistory()
+        Dim mon = Connected()
+        Unit.SetWord("0296=0201") : Unit.SetWord("0297=000C") : Unit.SetWord("0298=001F")
+        mon.cmdMon.PerformClick()
+        Assert.True(RunUntil(Function() TolAbnrmNow = &H201 And mon.EmDspBtn.BackColor.ToArgb() = Color.Red.ToArgb()))
+        Assert.Contains("異常発生", mon.EmDspBtn.Text)
+        Dim rows As New List(Of String)
+        AnswerModals(Sub() mon.EmDspBtn.PerformClick(),
+                     Sub(f)
+                         Dim alm = TryCast(f, frmAlmDisp)
+                         If alm Is Nothing Then Return
+                         For i As Short = 0 To 11 : rows.Add(alm.NowIjou(i).Text) : Next
+                         For i As Short = 0 To 4 : rows.Add(alm.IjouRai(i).Text) : Next
+                     End Sub)
+        Assert.StartsWith("●", rows(0))
+        Assert.StartsWith("　", rows(1))
+        Assert.StartsWith("●", rows(9))
+        Assert.Contains("Ｅ１２", rows(12))
+        Assert.Contains("Ｅ３１", rows(13))
+        Assert.Equal("3", rows(14))
+    End Sub
+
+    <Fact>
+    Public Sub TenUnansweredTriesOpenTheAlarmWindowWithE31()
+        Dim mon = Connected()
+        mon.tmrRcvTimeout.Interval = 50
+        mon.cmdMon.PerformClick()
+        Unit.Stop()
+        Dim texts = AnswerModals(Sub() RunUntil(Function() TolUaRXErFl = 1, 20))
+        Assert.Equal(1, TolUaRXErFl)
+        Assert.Contains(texts, Function(t) t.Contains("●　Ｅ３１"))
+        mon.tmrRcvTimeout.Interval = 1000
+    End Sub
+
+End Class
