@@ -15,10 +15,9 @@ Public Class MonitorTests
         mon.cmdMon.PerformClick()
         Assert.Equal("モニタ停止", mon.cmdMon.Text)
         Assert.False(mon.Command1.Visible)
-        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "12" And mon.UnitSTTx.Text <> ""))
-        Assert.Equal("A5", mon.IoBtDTx(0).Text)
+        Assert.True(RunUntil(Function() mon.IoBtDTx(0).Text = "A5" And mon.UnitSTTx.Text.Contains("多重通信運転")))
+        Assert.Equal("12", mon.IoBtUTx(0).Text)
         Assert.Contains("ボードレディ", mon.UnitSTTx.Text)
-        Assert.Contains("多重通信運転", mon.UnitSTTx.Text)
         Assert.Equal(Color.FromArgb(0, 0, &HF0), mon.Controls("IOPLED0").BackColor)
         Assert.Equal(Color.FromArgb(192, 192, 192), mon.Controls("IOPLED1").BackColor)
 

@@ -17,8 +17,13 @@ Friend Module UnitLink
         If MyProject.Forms.frmMon.Com1.PortOpen Then MyProject.Forms.frmMon.CloseComPort()
         MyProject.Forms.frmMon = Nothing
         Dim mon As frmMon = MyProject.Forms.frmMon
-        UaTRXFlg = 0 : UaPRTmd = 0 : OflMode = 0 : SlbATCmod = 0 : TolComCfl = 0
-        ToLnDSPmode = 0 : TolType = 0 : TolUaRXTmCo = 0 : TolUaRXErFl = 0 : FLSelSub = 0 : Eth_FLSel = 0
+        mon.tmrRcvTimeout.Interval = 1000
+        mon.tmrRedrawMon.Enabled = True
+        ToLnPalChgFl = 0 : ToLnDSPno = 0 : TolAbnrmDsF = 0 : TolAbnrmNow = 0 : TolAbnrmDspFl = 0
+        UaTRXFlg = 0 : OfltimRQ = 0 : SlbATCmod = 0 : TolmodVr = 0 : TolComCfl = 0
+        OFLdsPNchg = 0 : OFLWordDchg = 0 : OFLWdsVlrs = 0 : OFLscrVlrs = 0
+        TolRes(2) = 0 : TolRes(3) = 0 : TolAligDM = 0 : SEQslFLG = 0 : UaPRTmd = 0
+        OflMode = 0 : TolUaRXTmCo = 0 : TolUaRXErFl = 0 : ToLnDSPmode = 0 : TolType = 0 : FLSelSub = 0 : Eth_FLSel = 0
         UaTXAddDtcTB = New Object() {"", "03A000850001", "042501000002", "052501050002",
                         "062A001A0003", "000400920000", "009601000000", "019601000000",
                          "029600010000", "000400010000", "000600100000", "001600800000",
