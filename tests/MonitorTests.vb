@@ -1,12 +1,5 @@
 Public Class MonitorTests
 
-    Private Function Connected() As frmMon
-        Dim mon = StartLikeMain()
-        mon.TolConeBtn.PerformClick()
-        Assert.True(RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0))
-        Return mon
-    End Function
-
     <Fact>
     Public Sub MonitorShowsTheUnitsDataAndStatusEachCycle()
         Dim mon = Connected()

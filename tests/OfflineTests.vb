@@ -1,16 +1,5 @@
 Public Class OfflineTests
 
-    Private Function Connected() As frmMon
-        Dim mon = StartLikeMain()
-        mon.TolConeBtn.PerformClick()
-        Assert.True(RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0))
-        Return mon
-    End Function
-
-    Private Shared Function Idle() As Boolean
-        Return UaTXrq(0) = 0 And UaPRTmd = 0
-    End Function
-
     <Fact>
     Public Sub OfflineSimulationSendsTypedDataStatusAndAlarmsThenRestoresTheMode()
         Dim mon = Connected()

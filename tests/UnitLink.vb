@@ -39,6 +39,18 @@ Friend Module UnitLink
         Return mon
     End Function
 
+    ''' <summary>StartLikeMain, then "接続する" and Main's loop until the unit type is read.</summary>
+    Public Function Connected() As frmMon
+        Dim mon = StartLikeMain()
+        mon.TolConeBtn.PerformClick()
+        Assert.True(RunUntil(AddressOf Idle))
+        Return mon
+    End Function
+
+    Public Function Idle() As Boolean
+        Return UaTXrq(0) = 0 And UaPRTmd = 0
+    End Function
+
     ''' <summary>Runs Main's loop until done is true, at most seconds long; returns done.</summary>
     Public Function RunUntil(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
         Dim limit As Date = Now.AddSeconds(seconds)

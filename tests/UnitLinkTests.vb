@@ -2,10 +2,8 @@ Public Class UnitLinkTests
 
     <Fact>
     Public Sub ConnectReadsTheUnitType()
-        Dim mon = StartLikeMain()
-        mon.TolConeBtn.PerformClick()
+        Dim mon = Connected()
         Assert.Equal("切断する", mon.TolConeBtn.Text)
-        Assert.True(RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0))
         Assert.Equal("V-ENIF", mon.LblTolType.Text)
         mon.TolConeBtn.PerformClick()
         Assert.Equal("接続する", mon.TolConeBtn.Text)
@@ -17,7 +15,7 @@ Public Class UnitLinkTests
         Dim mon = StartLikeMain()
         Unit.SetWord("0000=000A")
         mon.TolConeBtn.PerformClick()
-        Assert.True(RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0))
+        Assert.True(RunUntil(AddressOf Idle))
         Assert.Equal("V-FLIF", mon.LblTolType.Text)
         Assert.Equal("FL-net", mon.EthPROTlbl.Text)
 
@@ -25,7 +23,7 @@ Public Class UnitLinkTests
         Unit.SetWord("0000=0001")
         Dim texts = AnswerModals(Sub()
                                      mon.TolConeBtn.PerformClick()
-                                     RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0)
+                                     RunUntil(AddressOf Idle)
                                  End Sub)
         Assert.Contains(texts, Function(t) t.Contains("TOLINE-V専用です"))
         Assert.Equal("TOLINE-M", mon.LblTolType.Text)
@@ -34,11 +32,9 @@ Public Class UnitLinkTests
 
     <Fact>
     Public Sub ReadBringsTheUnitsSettings()
-        Dim mon = StartLikeMain()
+        Dim mon = Connected()
         Unit.SetWord("03A0=0001") : Unit.SetWord("03A1=0040") : Unit.SetWord("03A4=0201")
         Unit.SetWord("0424=01F4") : Unit.SetWord("0626=0001") : Unit.SetWord("062B=00C8")
-        mon.TolConeBtn.PerformClick()
-        RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0)
         Dim texts = AnswerModals(Sub()
                                      mon.TolPalRdBtn.PerformClick()
                                      RunUntil(Function() TolComCfl = 0)
@@ -56,9 +52,7 @@ Public Class UnitLinkTests
 
     <Fact>
     Public Sub WriteCarriesTheSettingsIntoTheUnit()
-        Dim mon = StartLikeMain()
-        mon.TolConeBtn.PerformClick()
-        RunUntil(Function() UaTXrq(0) = 0 And UaPRTmd = 0)
+        Dim mon = Connected()
         EndADDVr = 100 : LineEstVr = 7 : SlbStDtVr(5) = &H8104 : ToLnDmAr(200, 0) = &H1234 : TolRes(1) = 1 : EthIPport = 6000
         Dim texts = AnswerModals(Sub()
                                      mon.Command1.PerformClick()
