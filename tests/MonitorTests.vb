@@ -17,8 +17,15 @@ Public Class MonitorTests
         Unit.SetWord("0096=0001")
         Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "00"))
 
+        Unit.SetWord("00B6=BEEF")
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(mon.VScroll1, New Object() {New ScrollEventArgs(ScrollEventType.LargeIncrement, 32)})
+        Assert.Equal(1, ToLnDSPno)
+        Assert.Equal("32", mon.lblUID(0).Text)
+        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "BE"))
+
         mon.DspTpComb.SelectedIndex = 2
-        Unit.SetWord("0016=0302")
+        Unit.SetWord("0026=0302")
         Assert.True(RunUntil(Function() mon.IoBtDTx(0).Text = "2" And mon.IoBtDTx(1).Text = "3"))
 
         mon.cmdMon.PerformClick()
