@@ -176,7 +176,8 @@ Public Class frmFLnet
         FL_CommandAr = CommandArComb.SelectedIndex
 
         ' This is reached only when every field passed. Each rejection exits before it and leaves
-        ' the form open.
+        ' the form open. The main window shows the stored values at once, as frmEtherPal's OK does.
+        ToLPalDSP()
         LEDReDspFLG = True
 
         Me.Close()

@@ -382,11 +382,11 @@ Partial Friend Class frmMon
 
         FileText.Clear()
         For i As Integer = 0 To filenames.Length - 1
-            FileText.AppendText(filenames(i) & Environment.NewLine)
+            FileText.AppendText(filenames(i) & vbCrLf)
         Next
 
-        ' Each name was followed by Environment.NewLine (CR LF), so the last two characters are
-        ' removed. Several files stay one per line.
+        ' Each name was followed by CR LF, so the last two characters are removed. Several files
+        ' stay one per line.
         If Microsoft.VisualBasic.Right(FileText.Text, 1) = vbLf Then
             FileText.Text = Mid(FileText.Text, 1, Len(FileText.Text) - 2)
         End If
@@ -670,6 +670,8 @@ Partial Friend Class frmMon
         ' The position is stored in twips, not pixels.
         PosY = VB6.PixelsToTwipsY(Top)
         PosX = VB6.PixelsToTwipsX(Left)
+        ' The port is closed here, on this form: EndApp runs after the form is gone.
+        Call CloseComPort()
         GoodbyKiss = True
     End Sub
 

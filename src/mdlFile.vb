@@ -252,7 +252,7 @@ L0:
                 If Eth_FLSel <> 2 Then      'FL以外
                     If Eth_FLSel <> 0 Then     'OFFの場合の読込みは継続
                         LoadPref = ""
-                        MsgBox("指定ファイルは異なる型式用で読めません" & vbCrLf & "FL-net用ファイルを指定してください", , "TOLINE Ethernet・FL-net")
+                        MsgBox("指定ファイルは異なる型式用で読めません" & vbCrLf & "Ethernet用ファイルを指定してください", , "TOLINE Ethernet・FL-net")
                         GoTo L1
                     End If
                 End If
@@ -269,7 +269,7 @@ L0:
                 If Eth_FLSel <> 1 Then      'Eth以外
                     If Eth_FLSel <> 0 Then     'OFFの場合の読込みは継続
                         LoadPref = ""
-                        MsgBox("指定ファイルは異なる型式用で読めません" & vbCrLf & "Ethernet用ファイルを指定してください", , "TOLINE Ethernet・FL-net")
+                        MsgBox("指定ファイルは異なる型式用で読めません" & vbCrLf & "FL-net用ファイルを指定してください", , "TOLINE Ethernet・FL-net")
                         GoTo L1
                     End If
                 End If

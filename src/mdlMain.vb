@@ -383,7 +383,7 @@ Module mdlMain
     End Sub
 
     Sub EndApp()
-        ' The serial port is closed before the form closes. End then stops the process without
+        ' frmMon_FormClosed has closed the serial port already. End then stops the process without
         ' returning to Main.
         frmMon.CloseComPort()
         frmMon.Close()
