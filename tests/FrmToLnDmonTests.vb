@@ -2,8 +2,7 @@ Public Class FrmToLnDmonTests
 
     ' Conditions 1 and 3 in use, as a loaded settings file gives them.
     Private Sub LoadConditions()
-        ShipSettingsFiles()
-        LoadPref(ProgramDir & PrefFile)
+        StartLikeMain()
         ToLnDmAr(0, 0) = &H1200 : ToLnDmAr(0, 1) = &H34
         ToLnDmAr(2, 0) = &H100 : ToLnDmAr(2, 1) = &HFFFF
         PrDtCoCHK()

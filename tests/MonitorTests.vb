@@ -3,13 +3,14 @@ Public Class MonitorTests
     <Fact>
     Public Sub MonitorShowsTheUnitsDataAndStatusEachCycle()
         Dim mon = Connected()
-        Unit.SetWord("03A4=0001")
-        Unit.SetWord("0096=12A5") : Unit.SetWord("0004=0011")
+        Unit.SetWord("03A4=0201")
+        Unit.SetWord("0096=12A5") : Unit.SetWord("029D=5A00") : Unit.SetWord("0004=0011")
         mon.cmdMon.PerformClick()
         Assert.Equal("モニタ停止", mon.cmdMon.Text)
         Assert.False(mon.Command1.Visible)
         Assert.True(RunUntil(Function() mon.IoBtDTx(0).Text = "A5" And mon.UnitSTTx.Text.Contains("多重通信運転")))
         Assert.Equal("12", mon.IoBtUTx(0).Text)
+        Assert.True(RunUntil(Function() mon.IoBtUTx(1).Text = "5A"))
         Assert.Contains("ボードレディ", mon.UnitSTTx.Text)
         Assert.Equal(Color.FromArgb(0, 0, &HF0), mon.Controls("IOPLED0").BackColor)
         Assert.Equal(Color.FromArgb(192, 192, 192), mon.Controls("IOPLED1").BackColor)
@@ -24,9 +25,17 @@ Public Class MonitorTests
         Assert.Equal("32", mon.lblUID(0).Text)
         Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "BE"))
 
+        mon.DspTpComb.SelectedIndex = 1
+        Unit.SetWord("01B6=C300")
+        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "C3"))
+
         mon.DspTpComb.SelectedIndex = 2
         Unit.SetWord("0026=0302")
         Assert.True(RunUntil(Function() mon.IoBtDTx(0).Text = "2" And mon.IoBtDTx(1).Text = "3"))
+
+        mon.DspTpComb.SelectedIndex = 3
+        Unit.SetWord("0006=8001")
+        Assert.True(RunUntil(Function() mon.IoBtUTx(0).Text = "80" And mon.IoBtDTx(0).Text = "01"))
 
         mon.cmdMon.PerformClick()
         Assert.Equal("モニタ開始", mon.cmdMon.Text)

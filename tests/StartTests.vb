@@ -2,11 +2,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartLoadsShippedSettingsAndShowsThem()
-        ShipSettingsFiles()
-        Assert.NotEqual("", LoadPref(ProgramDir & PrefFile))
-        Assert.NotEqual("", LoadCom(ProgramDir & ComFile))
+        Dim mon = StartLikeMain()
         ToLPalDSP()
-        Dim mon = MyProject.Forms.frmMon
         Assert.Equal("31", mon.lblGrID.Text)
         Assert.Equal("10", mon.lblLineEst.Text)
         Assert.Equal("マスタ機能 無", mon.lblMode.Text)
