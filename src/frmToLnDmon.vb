@@ -67,7 +67,6 @@ Friend Class frmToLnDmon
 
         ToLnPalChgFl = 1
 
-        '### v4expd ###
         frmMon.TolFlcansBtn.Visible = True
         If FLSelSub = 0 Or Eth_FLSel <> 2 Then frmMon.Command1.BackColor = ColorTranslator.FromOle(&HFF)
         ToLPalDSP()

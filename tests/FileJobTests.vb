@@ -5,14 +5,14 @@ Public Class FileJobTests
         Dim mon = StartLikeMain()
         Dim fln As String = IO.Path.Combine(ProgramDir, "jobs9.csv")
 
-        Dim said = ModalTexts.Said(Sub() mon.FileOpnBtn.PerformClick(),
+        Dim shown = Said(Sub() mon.FileOpnBtn.PerformClick(),
             Sub(f)
                 Dim name = Descendants(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.Text = "*.csv")
                 If name Is Nothing Then Return
                 name.Text = fln
                 Descendants(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             End Sub)
-        Assert.Contains("指定ファイル名称は" & fln, said)
+        Assert.Contains("指定ファイル名称は" & fln, shown)
         Assert.Equal(fln, mon.FileText.Text)
         EndADDVr = 77 : IpAddSbAr(3) = 99 : EthIPadd(1) = 99 * 256
         mon.FileWBtn.PerformClick()
