@@ -70,20 +70,20 @@ Friend Class frmAlmDisp
 
         End If
 
-        ' &H8000000F is an OLE system-colour value. Every row starts inactive before the bit loop
-        ' marks the active ones in white.
-        NowIjou(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(4).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(5).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(6).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(7).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(8).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(9).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(10).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        NowIjou(11).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        ' The system button-face colour marks a row inactive. Every row starts inactive before the
+        ' bit loop marks the active ones in white.
+        NowIjou(0).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(1).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(2).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(3).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(4).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(5).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(6).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(7).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(8).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(9).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(10).BackColor = System.Drawing.SystemColors.Control
+        NowIjou(11).BackColor = System.Drawing.SystemColors.Control
 
 
         'アラーム復帰のテキスト更新
@@ -135,7 +135,7 @@ Friend Class frmAlmDisp
             Else
                 ' This repeats the reset done above, so a row whose bit is clear always gets the
                 ' inactive colour.
-                NowIjou(cnt).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                NowIjou(cnt).BackColor = System.Drawing.SystemColors.Control
                 Select Case cnt
                     Case 0
                         NowIjou(0).Text = "　　Ｅ０１ 機器異常（ＲＯＭ、多重ＧＡ）"
@@ -219,7 +219,7 @@ Friend Class frmAlmDisp
                         IjouRai(cnt2).BackColor = System.Drawing.ColorTranslator.FromOle(wkAbnrmHis)
                 End Select
             Else
-                IjouRai(cnt2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                IjouRai(cnt2).BackColor = System.Drawing.SystemColors.Control
                 ' An empty entry shows only its 1-based position, for example "3" for cnt2 = 2, as
                 ' in the designer.
                 IjouRai(cnt2).Text = cnt2 + 1

@@ -116,7 +116,7 @@ Public Class frmFLnet
                 FL_ComMem1WtADD = chkint
             Else
                 MsgBox("コモンメモリ領域1書込先頭番地設定はH1FF以下の範囲です" & vbCrLf & "入力を無視します", MsgBoxStyle.OkOnly, "TOLINE Ethernet・FL-net")
-                ComMem1WtADDText.Text = FL_ComMem1WtADD
+                ComMem1WtADDText.Text = Hex(FL_ComMem1WtADD)
                 Exit Sub
             End If
         End If
@@ -127,7 +127,7 @@ Public Class frmFLnet
                 FL_ComMem1RdADD = chkint
             Else
                 MsgBox("コモンメモリ領域1読込先頭番地設定はH1FF以下の範囲です" & vbCrLf & "入力を無視します", MsgBoxStyle.OkOnly, "TOLINE Ethernet・FL-net")
-                ComMem1RdADDText.Text = FL_ComMem1RdADD
+                ComMem1RdADDText.Text = Hex(FL_ComMem1RdADD)
                 Exit Sub
             End If
         End If
@@ -139,7 +139,7 @@ Public Class frmFLnet
                 FL_ComMem2WtADD = chkint
             Else
                 MsgBox("コモンメモリ領域2書込先頭番地設定はH1FFF以下の範囲です" & vbCrLf & "入力を無視します", MsgBoxStyle.OkOnly, "TOLINE Ethernet・FL-net")
-                ComMem2WtADDText.Text = FL_ComMem2WtADD
+                ComMem2WtADDText.Text = Hex(FL_ComMem2WtADD)
                 Exit Sub
             End If
         End If
@@ -150,7 +150,7 @@ Public Class frmFLnet
                 FL_ComMem2RdADD = chkint
             Else
                 MsgBox("コモンメモリ領域2読込先頭番地設定はH1FFF以下の範囲です" & vbCrLf & "入力を無視します", MsgBoxStyle.OkOnly, "TOLINE Ethernet・FL-net")
-                ComMem2RdADDText.Text = FL_ComMem2RdADD
+                ComMem2RdADDText.Text = Hex(FL_ComMem2RdADD)
                 Exit Sub
             End If
         End If

@@ -116,8 +116,9 @@ Module mdlCom
                     TolUaRXTmCo = 0
                     If Not frmMon.Command1.Enabled Then frmMon.TolFlcansBtn.Visible = True
                     InitializedFLG = False
-                    ' ShowDialog is modal, so DoCom does not return until the alarm dialog closes.
-                    frmAlmDisp.ShowDialog()
+                    ' While the modal alarm dialog is open, tmrRedrawMon goes on calling DoCom; a
+                    ' dialog that is open already stays open.
+                    If Not frmAlmDisp.Visible Then frmAlmDisp.ShowDialog()
 
                 End If
 

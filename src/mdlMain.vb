@@ -947,19 +947,19 @@ Module mdlMain
 
         frmMon.ToLPalBtn.Text = "多重設定" 'UI_Alpha2
 
-        ' &H8000000F is the OLE system color for button face; it resets the alarm indicators.
-        frmAlmDisp.NowIjou(0).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(1).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(2).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(3).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(4).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(5).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(6).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(7).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(8).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(9).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(10).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        frmAlmDisp.NowIjou(11).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        ' The system button-face colour resets the alarm indicators.
+        frmAlmDisp.NowIjou(0).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(1).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(2).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(3).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(4).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(5).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(6).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(7).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(8).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(9).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(10).BackColor = System.Drawing.SystemColors.Control
+        frmAlmDisp.NowIjou(11).BackColor = System.Drawing.SystemColors.Control
 
 
         frmAlmDisp.Check1(0).Visible = False

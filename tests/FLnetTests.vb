@@ -37,8 +37,10 @@ Public Class FLnetTests
     <Fact>
     Public Sub OkRefusesWrongFieldsAndKeepsTheDialogOpen()
         Dim mon = FLnetStart()
+        FL_ComMem2WtADD = &H1F
         Dim stayed As New List(Of Boolean)
         Dim texts As String = ""
+        Dim refilled As String = ""
         Said(Sub() mon.EthSecPBtn.PerformClick(),
              Sub(f)
                  Dim fl = TryCast(f, frmFLnet)
@@ -47,7 +49,7 @@ Public Class FLnetTests
                      Sub()
                          fl.NodeNAMEText.Text = "" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible)
                          fl.ComMem1WtADDText.Text = "200" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible)
-                         fl.ComMem2WtADDText.Text = "2000" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible)
+                         fl.ComMem2WtADDText.Text = "2000" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible) : refilled = fl.ComMem2WtADDText.Text
                          fl.TokenMonTMText.Text = "0" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible)
                          fl.TokenMonTMText.Text = "10" : fl.MinFlmGapText.Text = "51" : fl.HnENTBt.PerformClick() : stayed.Add(fl.Visible)
                      End Sub)
@@ -59,6 +61,7 @@ Public Class FLnetTests
         Assert.Contains("最小許容フレーム間隔設定は50以下の範囲です", texts)
         Assert.Equal({True, True, True, True, True}, stayed.ToArray())
         Assert.Equal(0, FL_ComMem1WtADD)
+        Assert.Equal("1F", refilled)
         mon.Close()
     End Sub
 

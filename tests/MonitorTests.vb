@@ -65,16 +65,54 @@ Public Class MonitorTests
         Assert.Equal("3", rows(14))
     End Sub
 
-    <Fact>
-    Public Sub TenUnansweredTriesOpenTheAlarmWindowWithE31()
+    ''' <summary>
+    ''' Monitoring on, then the unit stops: Main's loop runs until the ten unanswered tries end
+    ''' in the communication error; answer gets the alarm window that opens. Returns the texts of
+    ''' the windows that opened.
+    ''' </summary>
+    Private Shared Function LinkLost(ByVal answer As Action(Of frmAlmDisp)) As List(Of String)
         Dim mon = Connected()
         mon.tmrRcvTimeout.Interval = 50
         mon.cmdMon.PerformClick()
         Unit.Stop()
-        Dim texts = AnswerModals(Sub() RunUntil(Function() TolUaRXErFl = 1, 20))
+        Try
+            Return AnswerModals(Sub() RunUntil(Function() TolUaRXErFl = 1, 20),
+                                Sub(f)
+                                    If TypeOf f Is frmAlmDisp Then answer(CType(f, frmAlmDisp))
+                                End Sub)
+        Finally
+            mon.tmrRcvTimeout.Interval = 1000
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub TenUnansweredTriesOpenTheAlarmWindowWithE31()
+        Dim colours As New List(Of Integer)
+        Dim texts = LinkLost(Sub(alm)
+                                 colours.Add(alm.NowIjou(9).BackColor.ToArgb())
+                                 colours.Add(alm.NowIjou(0).BackColor.ToArgb())
+                                 colours.Add(alm.IjouRai(4).BackColor.ToArgb())
+                             End Sub)
         Assert.Equal(1, TolUaRXErFl)
         Assert.Contains(texts, Function(t) t.Contains("●　Ｅ３１"))
-        mon.tmrRcvTimeout.Interval = 1000
+        Assert.Equal(Enumerable.Repeat(SystemColors.Control.ToArgb(), 3), colours)
+    End Sub
+
+    <Fact>
+    Public Sub TheOpenAlarmWindowStaysOpenThroughFurtherTimeouts()
+        Dim secondRun As Boolean, stillOpen As Boolean
+        Dim texts = LinkLost(Sub(alm)
+                                 Dim high As Boolean, limit As Date = Now.AddSeconds(15)
+                                 Do Until secondRun Or Now > limit
+                                     Application.DoEvents()
+                                     high = high Or TolUaRXTmCo >= 5
+                                     secondRun = high And TolUaRXTmCo < 5
+                                 Loop
+                                 stillOpen = alm.Visible
+                             End Sub)
+        Assert.True(secondRun)
+        Assert.True(stillOpen)
+        Assert.Single(texts)
     End Sub
 
 End Class
