@@ -368,8 +368,8 @@ Module mdlMain
 
             'もし中止ボタンが操作されていればループを抜ける
             If GoodbyKiss Or GoodbyKick Then
-                ' Either flag ends the loop. EndApp then closes the port and terminates the
-                ' process.
+                ' Either flag ends the loop. EndApp then terminates the process; the port was
+                ' closed when frmMon closed.
                 ExitFLG = False
             End If
 
