@@ -183,9 +183,7 @@ Partial Friend Class frmMon
         tx = Microsoft.VisualBasic.Right(tx, 2)
         hiTx = Mid(tx, 1, 1)
         loTx = Mid(tx, 2, 1)
-        dt = hxdchk(hiTx) * 16
-        dt = dt + hxdchk(loTx)
-        Return dt
+        Return hxdchk(hiTx) * 16 + hxdchk(loTx)
     End Function
 
 #End Region
