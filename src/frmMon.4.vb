@@ -319,7 +319,9 @@ Partial Friend Class frmMon
                 g.FillEllipse(System.Drawing.Brushes.Cyan, 2, 2, 106, 48)
         End Select
         g.Dispose()
+        Dim oldImage As System.Drawing.Image = PiUaTRX.Image
         PiUaTRX.Image = drawArea
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Com1_OnComm(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Com1.OnComm
