@@ -101,7 +101,7 @@ Partial Friend Class frmMon
             If (dt And chk) Then
                 ' cl packs red, green and blue as bytes 2, 1 and 0: cl = &H004080 gives 0, 64,
                 ' 128.
-                rcd = (cl / 65536 And &HFF)
+                rcd = (cl \ 65536 And &HFF)
                 rcd1 = ((cl And &HFF00S) / 256 And &HFF)
                 re = (Fix(cl And &HFF))
                 Controls.Item("IOPLED" & n * 16 + j).BackColor = Color.FromArgb(rcd, rcd1, re)
