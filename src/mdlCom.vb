@@ -103,10 +103,10 @@ Module mdlCom
                 If TolUaRXTmCo < 10 Then
 
                     RcvStep = 0
-                    UaPRTmd = 0
+                    UaPRTmd = 1
                     ' Resends the stored frame unchanged instead of rebuilding it from current
                     ' values.
-                    frmMon.Com1.Output = UaTXbuf
+                    If frmMon.Com1.PortOpen = True Then frmMon.Com1.Output = UaTXbuf
                     frmMon.tmrRcvTimeout.Enabled = True '受信待ちTimer ON
                 Else
 
@@ -262,7 +262,9 @@ Module mdlCom
                     cdt = cdt & WdHextoASC(FL_Reserve2, 4)
                     cdt = cdt & WdHextoASC(FL_StsInfSysReg, 4)
                     cdt = cdt & WdHextoASC(FL_CommandAr, 4)
-                    cdt = cdt & WdHextoASC(FL_Reserve3(8), 4)
+                    For i = 0 To 8
+                        cdt = cdt & WdHextoASC(FL_Reserve3(i), 4)
+                    Next i
                 Else
                     cdt = cdt + WdHextoASC(EthTxItv, 4)                             '''EL
                     cdt = cdt + WdHextoASC(EthTmout, 4)                             '''EL
@@ -522,6 +524,8 @@ Module mdlCom
                 EndADDVr = ASC4toWdHex(6)
                 ToltypeVr = ASC4toWdHex(10)
                 SlbATCVr = ASC4toWdHex(14)
+                ' During automatic setting, write 1 sends this word as 0.
+                If SlbATCmod = 3 Then SlbATCVr = 0
                 For i = 0 To 127
                     ' Offsets follow the write layout of request 1: words at 2 to 14, 128 words at
                     ' 18 to 526, LineEstVr at 530.

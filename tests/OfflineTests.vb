@@ -54,6 +54,7 @@ Public Class OfflineTests
         Assert.Contains(texts, Function(t) t.Contains("子局機能自動設定が完了しました"))
         Assert.Equal(0, SlbATCmod)
         Assert.Equal(0, Word(&H625))
+        Assert.Equal(0, Word(&H3A3))
         Assert.Equal(&H201, SlbStDtVr(0))
         Assert.Equal("送信局", mon.SType(1).Text)
         Assert.True(mon.cmdMon.Visible)

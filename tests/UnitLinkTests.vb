@@ -65,6 +65,20 @@ Public Class UnitLinkTests
         Assert.Equal(&H1234, Word(&H525 + 2 * (200 - 128)))
         Assert.Equal(1, Word(&H626))
         Assert.Equal(6000, Word(&H62A + 21))
+
+        mon = StartLikeMain()
+        Unit.SetWord("0000=000A")
+        mon.TolConeBtn.PerformClick()
+        Assert.True(RunUntil(AddressOf Idle))
+        FL_TokenMonTM = 100 : FL_Reserve3(0) = &H1111 : FL_Reserve3(8) = &H2222
+        texts = AnswerModals(Sub()
+                                 mon.Command1.PerformClick()
+                                 RunUntil(Function() TolComCfl = 0)
+                             End Sub)
+        Assert.Contains("多重への設定転送が完了しました", texts(0))
+        Assert.Equal(100, Word(&H62A + 12))
+        Assert.Equal(&H1111, Word(&H62A + 17))
+        Assert.Equal(&H2222, Word(&H62A + 25))
     End Sub
 
 End Class
