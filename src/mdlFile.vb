@@ -94,7 +94,7 @@ Module mdlFile
             WriteLine(1, EthProtSel, "EthProtSel", "プロトコル選択", 0)                 'サポートツール上はV_TOLINE_ENT命令での通信設定とする
 
             ' The FL-net and Ethernet branches write different record counts. LoadPref chooses its
-            ' branch by Eth_FLSel, so both routines must be changed together.
+            ' branch by the file type in the header, so both routines must be changed together.
             If Eth_FLSel = 2 Then
                 'FL-net
                 WriteLine(1, FL_NodeNAMEwd(0), "FL_NodeNAMEwd(0)", "ノード名 1, 2文字目", 0)
@@ -213,6 +213,7 @@ L0:
     Function LoadPref(ByRef fln As String) As String
         Dim DataST As Short
         Dim HedStr() As Object = New Object(3) {}
+        Dim FlFile As Boolean
         Dim FlCom As String = ""
 
         '   ローカル上は画面表示の初期設定を行う
@@ -241,7 +242,8 @@ L0:
 
             ' Characters 10-11 of the third header field are "FL" only in FL-net files written by
             ' SavePref, because "V_TOLINE " is 9 characters long.
-            If Mid(HedStr(1), 10, 2) = "FL" Then
+            FlFile = (Mid(HedStr(1), 10, 2) = "FL")
+            If FlFile Then
                 If Mid(HedStr(1), 1, 2) <> "V_" Then
                     LoadPref = ""
                     MsgBox("指定ファイルは異なる型式用で読めません" & vbCrLf & "V-ENIF用ファイルを指定してください", , "TOLINE Ethernet・FL-net")
@@ -369,9 +371,9 @@ L0:
             Input(1, HedStr(2))
 
 
-            ' The branch follows the current Eth_FLSel, not the type found in the header. With
-            ' Eth_FLSel 0 the Ethernet layout is used.
-            If Eth_FLSel = 2 Then
+            ' The branch follows the type found in the header, so with Eth_FLSel 0 either
+            ' layout is read as the file was written.
+            If FlFile Then
                 'FL
                 Input(1, FL_NodeNAMEwd(0))           'NNMID_A
                 Input(1, HedStr(0))
