@@ -1180,15 +1180,15 @@ Module mdlMain
         Dim str5 As String
         ' Five 16-bit words become a 10-character name, taking the high byte and then the low byte
         ' of each word.
-        str5 = Chr(FL_NodeNAMEwd(0) / &H100S)
+        str5 = Chr(FL_NodeNAMEwd(0) \ &H100S)
         str5 = str5 & Chr(FL_NodeNAMEwd(0) And &HFFS)
-        str5 = str5 & Chr(FL_NodeNAMEwd(1) / &H100S)
+        str5 = str5 & Chr(FL_NodeNAMEwd(1) \ &H100S)
         str5 = str5 & Chr(FL_NodeNAMEwd(1) And &HFFS)
-        str5 = str5 & Chr(FL_NodeNAMEwd(2) / &H100S)
+        str5 = str5 & Chr(FL_NodeNAMEwd(2) \ &H100S)
         str5 = str5 & Chr(FL_NodeNAMEwd(2) And &HFFS)
-        str5 = str5 & Chr(FL_NodeNAMEwd(3) / &H100S)
+        str5 = str5 & Chr(FL_NodeNAMEwd(3) \ &H100S)
         str5 = str5 & Chr(FL_NodeNAMEwd(3) And &HFFS)
-        str5 = str5 & Chr(FL_NodeNAMEwd(4) / &H100S)
+        str5 = str5 & Chr(FL_NodeNAMEwd(4) \ &H100S)
         str5 = str5 & Chr(FL_NodeNAMEwd(4) And &HFFS)
         FL_NodeNAME = str5
     End Sub
