@@ -3,7 +3,7 @@ Public Class FileJobTests
     <Fact>
     Public Sub ChosenFileIsWrittenThenReadBackOntoTheMainWindow()
         Dim mon = StartLikeMain()
-        Dim fln As String = IO.Path.Combine(ProgramDir, "jobs9.csv")
+        Dim fln As String = IO.Path.Combine(ProgramDir, "settings.csv")
 
         Dim shown = Said(Sub() mon.FileOpnBtn.PerformClick(),
             Sub(f)
@@ -28,7 +28,7 @@ Public Class FileJobTests
     <Fact>
     Public Sub FileDroppedOnTheNameFieldIsTakenWhole()
         Dim mon = StartLikeMain()
-        Dim fln As String = IO.Path.Combine(ProgramDir, "jobs9.csv")
+        Dim fln As String = IO.Path.Combine(ProgramDir, "settings.csv")
         IO.File.WriteAllText(fln, "")
         Dim e As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {fln}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
         For Each name As String In {"OnDragEnter", "OnDragDrop"}
@@ -46,7 +46,7 @@ Public Class FileJobTests
         mon.FileText.Text = IO.Path.Combine(ProgramDir, "nofile.csv")
         Assert.Contains("指定ファイルがありません", Said(Sub() mon.FileRBtn.PerformClick()))
 
-        Dim ro As String = IO.Path.Combine(ProgramDir, "jobs9ro.csv")
+        Dim ro As String = IO.Path.Combine(ProgramDir, "readonly.csv")
         IO.File.WriteAllText(ro, "")
         IO.File.SetAttributes(ro, IO.FileAttributes.ReadOnly)
         mon.FileText.Text = ro
