@@ -73,19 +73,20 @@ Partial Friend Class frmEtherPal
             ' Rebuilds the device number from the stored pair: the low byte of element 1 becomes
             ' bits 16-23 and element 0 is the low 16 bits. The tag in the high byte of element 1
             ' is dropped. For example, PLCdv1(1)=&H9001 and PLCdv1(0)=&H2345 give &H12345 (74565).
-            PLCdvNoText(0).Text = CLng(CShort(PLCdv1(1) And &HFF) * &H10000 And &HFF0000) + PLCdv1(0)
+            ' Under HiLINK the pair holds a byte offset, so the number shown is put back instead.
+            If EthProtSel = 2 Then PLCdvNoText(0).Text = PLCDVBAKUP(0) Else PLCdvNoText(0).Text = CLng(CShort(PLCdv1(1) And &HFF) * &H10000 And &HFF0000) + PLCdv1(0)
             Exit Sub
         ElseIf Not IsDigit(PLCdvNoText(1).Text) Then
-            PLCdvNoText(1).Text = CLng(CShort(PLCdv2(1) And &HFF) * &H10000 And &HFF0000) + PLCdv2(0)
+            If EthProtSel = 2 Then PLCdvNoText(1).Text = PLCDVBAKUP(1) Else PLCdvNoText(1).Text = CLng(CShort(PLCdv2(1) And &HFF) * &H10000 And &HFF0000) + PLCdv2(0)
             Exit Sub
         ElseIf Not IsDigit(PLCdvNoText(2).Text) Then
-            PLCdvNoText(2).Text = CLng(CShort(PLCdv3(1) And &HFF) * &H10000 And &HFF0000) + PLCdv3(0)
+            If EthProtSel = 2 Then PLCdvNoText(2).Text = PLCDVBAKUP(2) Else PLCdvNoText(2).Text = CLng(CShort(PLCdv3(1) And &HFF) * &H10000 And &HFF0000) + PLCdv3(0)
             Exit Sub
         ElseIf Not IsDigit(PLCdvNoText(3).Text) Then
-            PLCdvNoText(3).Text = CLng(CShort(PLCdv4(1) And &HFF) * &H10000 And &HFF0000) + PLCdv4(0)
+            If EthProtSel = 2 Then PLCdvNoText(3).Text = PLCDVBAKUP(3) Else PLCdvNoText(3).Text = CLng(CShort(PLCdv4(1) And &HFF) * &H10000 And &HFF0000) + PLCdv4(0)
             Exit Sub
         ElseIf Not IsDigit(PLCdvNoText(4).Text) Then
-            PLCdvNoText(4).Text = CLng(CShort(PLCdv5(1) And &HFF) * &H10000 And &HFF0000) + PLCdv5(0)
+            If EthProtSel = 2 Then PLCdvNoText(4).Text = PLCDVBAKUP(4) Else PLCdvNoText(4).Text = CLng(CShort(PLCdv5(1) And &HFF) * &H10000 And &HFF0000) + PLCdv5(0)
             Exit Sub
         End If
 
@@ -359,8 +360,8 @@ Partial Friend Class frmEtherPal
                         Exit Sub
                     End If
             End Select
-            ' For HiLINK, element 1 is always 0. So restoring the number from the pair gives back
-            ' the byte offset, not the number that was typed.
+            ' For HiLINK, element 1 is always 0 and element 0 holds the byte offset, not the number
+            ' that was typed.
             PLCdv1(1) = TOLPLCcheckHI1
             PLCdv1(0) = TOLPLCcheck
 

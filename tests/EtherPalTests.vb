@@ -49,6 +49,7 @@ Public Class EtherPalTests
         EthProtSel = 0
         Dim stayed As New List(Of Boolean)
         Dim texts As String = ""
+        Dim hiLink As String = ""
         Said(Sub() mon.EthSecPBtn.PerformClick(),
              Sub(f)
                  Dim ep = TryCast(f, frmEtherPal)
@@ -61,12 +62,19 @@ Public Class EtherPalTests
                          ep.PLCdvNoText(0).Text = "131072" : ep.HnENTBt.PerformClick() : stayed.Add(ep.Visible)
                          ep.Text2.Text = "80" : ep.HnENTBt.PerformClick() : stayed.Add(ep.Visible)
                      End Sub)
+                 ' Under HiLINK a refused device number comes back as the number shown, not the
+                 ' byte offset that the pair holds (10192 for D1000).
+                 Boxes(Sub() ep.EthPROComb.SelectedIndex = 2, True)
+                 ep.PLCdvNoText(1).Text = ""
+                 texts &= Boxes(Sub() ep.HnENTBt.PerformClick())
+                 hiLink = ep.PLCdvNoText(1).Text
              End Sub)
         Assert.Contains("10進数値を入力して下さい", texts)
         Assert.Contains("IPアドレス設定は255以下の範囲です", texts)
         Assert.Contains("デバイス番号設定は131071以下の範囲です", texts)
         Assert.Contains("PLCポート番号設定は1024～65535以下の範囲です", texts)
         Assert.Equal({True, True, True, True}, stayed.ToArray())
+        Assert.Equal("1000", hiLink)
         Assert.Equal(0, ToLnPalChgFl)
         mon.Close()
     End Sub
